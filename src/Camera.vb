@@ -76,7 +76,7 @@ Public Class Camera
         ocWeb(cProduct1.Text)
     End Sub
 
-    Private Sub Label12_Click(sender As Object, e As EventArgs)
+    Private Sub Label12_Click(sender As Object, e As EventArgs) Handles cProduct2.Click
         ocWeb(cProduct2.Text)
     End Sub
 
