@@ -39,11 +39,13 @@ Namespace My
             If display = IntPtr.Zero Then Return False
             Dim keys(31) As Byte
             XQueryKeymap(display, keys)
+            Dim down As Boolean = False
             For Each keysym In {left, right}
                 Dim code As Integer = XKeysymToKeycode(display, New IntPtr(keysym))
-                If code > 0 AndAlso (keys(code \ 8) And (1 << (code Mod 8))) <> 0 Then KeyDown = True
+                If code > 0 AndAlso (keys(code \ 8) And (1 << (code Mod 8))) <> 0 Then down = True
             Next
             XCloseDisplay(display)
+            Return down
         End Function
     End Class
 End Namespace
