@@ -22,14 +22,31 @@ Module Program
     End Function
 
     ''' <summary>
-    ''' Raises the control's Click event, as a mouse click does.
+    ''' Raises one of the control's events (Click, Activated ...), as Windows does.
     ''' </summary>
-    Sub Click(control As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    Sub Raise(control As Control, eventName As String)
+        Dim method = control.GetType().GetMethod("On" & eventName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        method.Invoke(control, {EventArgs.Empty})
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Waits for the lens calculator's timer tick, which recalculates after an edit.
+    ''' </summary>
+    Sub Recalculate(dash As dashLensCalculator)
+        Dim deadline = DateTime.Now.AddSeconds(10)
+        Do While dash.Timer1.Enabled AndAlso DateTime.Now < deadline
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Assert.False(dash.Timer1.Enabled)
     End Sub
 
     Function Dashboard(Of T As UserControl)(form As main) As T
         Return form.Controls.OfType(Of T)().Single()
+    End Function
+
+    Function Card(dash As dashLensCalculator, id As String) As Camera
+        Return dash.FlowLayoutPanel1.Controls.OfType(Of Camera)().Single(Function(c) c.Name = id)
     End Function
 End Module
