@@ -24,7 +24,7 @@ Public Class calculation
     Private Shared Function step_1() As Boolean
         For Each device In ALL_Camera
             ' check resolution
-            If (device.resolution_x_w / main.resolution >= main.resolution) And device.resolution_y_h / main.resolution <> 0 Then
+            If (device.resolution_x_w / main.resolution >= main.fovW) And device.resolution_y_h / main.resolution >= main.fovH Then
                 Filter(device.id, 0) = True
             Else
                 Filter(device.id, 0) = False

@@ -19,8 +19,12 @@ Public Class LensCalculatorTest
         Assert.Equal(Color.Black, card2.ForeColor)
         Assert.Equal({"d2: 234mm", "d0: 336mm", "20mm", "15mm", "64 Px/mm"}, {card2.cCalculated1.Text, card2.cCalculated1a.Text, card2.cCalculated2.Text, card2.cCalculated3.Text, card2.cCalculated4.Text})
         Assert.Equal({"Objektiv: 50mm", "AO000547", "Zwischenring: 5mm", "AO000175", "2x AO000399"}, {card2.cTextFat5.Text, card2.cProduct1.Text, card2.cTextFat6.Text, card2.cProduct2.Text, card2.cProduct3.Text})
-        ' Camera 1 has 640 px: 640 / 26 is less than the 26 Px/mm asked for.
-        Assert.Equal(Color.DarkGray, Card(dash, "1").ForeColor)
+        ' Camera 1 spans the 20 mm width with 640 px, 32 Px/mm, above the 26 asked for.
+        Assert.Equal(Color.Black, Card(dash, "1").ForeColor)
+        ' At 10 Px/mm a 100 x 100 field needs 1000 px each way: camera 2 has 1280 x 960,
+        ' camera 3 1600 x 1200.
+        dash = Enter("500", "100", "100", "10")
+        Assert.Equal({Color.DarkGray, Color.Black}, {Card(dash, "2").ForeColor, Card(dash, "3").ForeColor})
     End Sub
 
     <Fact>
