@@ -197,6 +197,7 @@ Public Class database
         ' maxID(1) at 1.
         maxID(0) = -1
         maxID(1) = -1
+        maxID(2) = -1
         Create_Camera()
         Create_CMOUNT()
         Create_COMPACT()
