@@ -48,6 +48,10 @@ Public Class dashLensCalculator
         ' The camera list is rebuilt only when calculation.start() returns True; otherwise the
         ' previous list stays.
         If calculation.start() Then
+            ' Disposing the old cards frees their window handles.
+            For n As Integer = FlowLayoutPanel1.Controls.Count - 1 To 0 Step -1
+                FlowLayoutPanel1.Controls(n).Dispose()
+            Next
             FlowLayoutPanel1.Controls.Clear()
             showAll()
         End If

@@ -49,8 +49,10 @@ Public Class LensCalculatorTest
     Sub FocalLengthChoiceShiftsTheLensAndFailsPastTheListEnd()
         ' Defaults: the closest lenses are 34 mm (id 6) for camera 1 and 72.8 mm, the last, for camera 3.
         Dim dash = Dashboard(Of dashLensCalculator)(Program.Start())
+        Dim oldCard = Card(dash, "1")
         dash.lcChangeG.Checked = True
         Recalculate(dash)
+        Assert.True(oldCard.IsDisposed)
         Assert.Equal("Objektiv: 50mm", Card(dash, "1").cTextFat5.Text)
         Assert.Equal(Color.Black, Card(dash, "1").ForeColor)
         Assert.Equal("Objektiv: 75mm", Card(dash, "3").cTextFat5.Text)
