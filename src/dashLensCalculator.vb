@@ -159,9 +159,9 @@ Public Class dashLensCalculator
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Dim cm As Double = 0
-        ' An empty box or a plain "0" shows 0 instead of dividing; otherwise 20 Px/mm gives 1/20 =
-        ' 0.05 mm/Px.
-        If lcResolution.TextLength > 0 And lcResolution.Text <> "0" Then
+        ' A resolution of 0 (an empty, zero or unreadable box) shows 0 instead of dividing;
+        ' otherwise 20 Px/mm gives 1/20 = 0.05 mm/Px.
+        If main.resolution <> 0 Then
             cm = Math.Round(1 / main.resolution, 6)
         End If
         lcResolution_now.Text = String.Format("= {0} mm/Px", cm)
