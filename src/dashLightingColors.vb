@@ -187,6 +187,9 @@ Public Class dashLightingColors
 
 
         ' zeichnet die Kombifarben
+        For n As Integer = FlowLayoutPanel1.Controls.Count - 1 To 0 Step -1
+            FlowLayoutPanel1.Controls(n).Dispose()
+        Next
         FlowLayoutPanel1.Controls.Clear()
         ' Any key without a case leaves the swatch panel empty, since it was cleared above.
         Select Case kombi

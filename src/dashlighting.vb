@@ -87,6 +87,11 @@ Public Class dashLighting
     ''' </summary>
     Private Sub setPicture(pic As Integer, Optional res As Boolean = False)
         If res = True Then
+            ' Each box holds its own copy of the resource bitmap, so both are disposed.
+            For n As Integer = FlowLayoutPanel1.Controls.Count - 1 To 0 Step -1
+                FlowLayoutPanel1.Controls(n).BackgroundImage.Dispose()
+                FlowLayoutPanel1.Controls(n).Dispose()
+            Next
             FlowLayoutPanel1.Controls.Clear()
             InfoText = ""
             InfoBild = 1
