@@ -72,15 +72,15 @@ Public Class Camera
 
     End Sub
 
-    Private Sub Label10_Click(sender As Object, e As EventArgs) Handles cProduct1.Click
+    Private Sub cProduct1_Click(sender As Object, e As EventArgs) Handles cProduct1.Click
         ocWeb(cProduct1.Text)
     End Sub
 
-    Private Sub Label12_Click(sender As Object, e As EventArgs) Handles cProduct2.Click
+    Private Sub cProduct2_Click(sender As Object, e As EventArgs) Handles cProduct2.Click
         ocWeb(cProduct2.Text)
     End Sub
 
-    Private Sub Label14_Click(sender As Object, e As EventArgs) Handles cProduct3.Click
+    Private Sub cProduct3_Click(sender As Object, e As EventArgs) Handles cProduct3.Click
         ocWeb("AO000399")
     End Sub
 

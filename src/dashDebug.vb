@@ -5,7 +5,7 @@ Public Class dashDebug
         sLanguage = main.slanguage
 
     End Sub
-    Private Sub dashInformation_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub dashDebug_Load(sender As Object, e As EventArgs) Handles MyBase.Load
     End Sub
    
 End Class

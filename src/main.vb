@@ -122,10 +122,10 @@ Public Class main
     Private Sub navObjektivrechner_Click(sender As Object, e As EventArgs) Handles mHeader1.Click
         dashChange(0)
     End Sub
-    Private Sub nahBeleuchtung_Click(sender As Object, e As EventArgs) Handles mHeader2.Click
+    Private Sub navBeleuchtung_Click(sender As Object, e As EventArgs) Handles mHeader2.Click
         dashChange(1)
     End Sub
-    Private Sub nahBeleuchtungsfarben_Click(sender As Object, e As EventArgs) Handles mHeader3.Click
+    Private Sub navBeleuchtungsfarben_Click(sender As Object, e As EventArgs) Handles mHeader3.Click
         dashChange(2)
     End Sub
 
@@ -167,7 +167,7 @@ Public Class main
         MousePos.Start()
         setLanguage.Show(navLanguage, New Point(0, 25))
     End Sub
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles MousePos.Tick
+    Private Sub MousePos_Tick(sender As Object, e As EventArgs) Handles MousePos.Tick
         Dim xPos As Integer = PointToClient(MousePosition).X
         Dim yPos As Integer = PointToClient(MousePosition).Y
         Dim hlangindex As Integer = 24 * 2
@@ -198,7 +198,7 @@ Public Class main
         End If
     End Sub
 
-    Private Sub navLanguage_MouseMove(sender As Object, e As MouseEventArgs) Handles navLanguageSelected.MouseMove
+    Private Sub navLanguageSelected_MouseMove(sender As Object, e As MouseEventArgs) Handles navLanguageSelected.MouseMove
 
     End Sub
 
