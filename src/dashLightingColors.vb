@@ -15,16 +15,15 @@ Public Class dashLightingColors
     Private Sub SetLanguege()
         ' language.fdashLighting_Colors must hold at least 21 entries (indexes 0..20).
         sLanguage = main.slanguage
-        ' Inside this method, "vorne" is this local string and hides the vorne Sub. Each colour
-        ' text ends in a newline so the concatenated cells stack one name per line.
-        Dim vorne As String = String.Format("{0}{1}", language.fdashLighting_Colors(0), vbNewLine) ' weiß
-        Dim silber As String = String.Format("{0}{1}", language.fdashLighting_Colors(1), vbNewLine) ' silber
+        ' Each colour text ends in a newline so the concatenated cells stack one name per line.
+        Dim weiss As String = String.Format("{0}{1}", language.fdashLighting_Colors(0), vbNewLine) ' weiß
+        Dim schwarz As String = String.Format("{0}{1}", language.fdashLighting_Colors(1), vbNewLine) ' schwarz
         Dim rot As String = String.Format("{0}{1}", language.fdashLighting_Colors(2), vbNewLine) ' rot
         Dim gruen As String = String.Format("{0}{1}", language.fdashLighting_Colors(3), vbNewLine) ' grün
         Dim blau As String = String.Format("{0}{1}", language.fdashLighting_Colors(4), vbNewLine) ' blau
-        Dim wss As String = String.Format("{0}{1}{2}", language.fdashLighting_Colors(5), vbNewLine, language.fdashLighting_Colors(6))
-        ' No newline here, so schwarz only works as a whole cell, never as a prefix.
-        Dim schwarz As String = String.Format("{0}", language.fdashLighting_Colors(7)) ' schwarz
+        Dim nichtZielfuehrend As String = String.Format("{0}{1}{2}", language.fdashLighting_Colors(5), vbNewLine, language.fdashLighting_Colors(6))
+        ' No newline here, so alleMoeglich only works as a whole cell, never as a prefix.
+        Dim alleMoeglich As String = String.Format("{0}", language.fdashLighting_Colors(7))
 
         lcPanelHeader1.Text = String.Format("{0}", language.fdashLighting_Colors(8))
         lcPanelHeader2.Text = String.Format("{0}", language.fdashLighting_Colors(9))
@@ -38,58 +37,58 @@ Public Class dashLightingColors
         lcHeader1.Text = String.Format("{0}", language.fdashLighting_Colors(20))
 
         ' Fat1..Fat5 are the column headers along the top.
-        lcMatrixTextFat1.Text = vorne
-        lcMatrixTextFat2.Text = silber
+        lcMatrixTextFat1.Text = weiss
+        lcMatrixTextFat2.Text = schwarz
         lcMatrixTextFat3.Text = rot
         lcMatrixTextFat4.Text = gruen
         lcMatrixTextFat5.Text = blau
 
         ' Fat6..Fat10 are the row headers down the left, in the same order as the columns.
-        lcMatrixTextFat6.Text = vorne
-        lcMatrixTextFat7.Text = silber
+        lcMatrixTextFat6.Text = weiss
+        lcMatrixTextFat7.Text = schwarz
         lcMatrixTextFat8.Text = rot
         lcMatrixTextFat9.Text = gruen
         lcMatrixTextFat10.Text = blau
 
-        ' The diagonal cells Text1, 7, 13, 19 and 25 always show wss.
-        lcMatrixText1.Text = wss
-        lcMatrixText2.Text = schwarz
+        ' The diagonal cells Text1, 7, 13, 19 and 25 always show nichtZielfuehrend.
+        lcMatrixText1.Text = nichtZielfuehrend
+        lcMatrixText2.Text = alleMoeglich
 
         ' The matrix is a 5x5 grid. Cells run row by row, Text1..Text5 in the first row. Each cell
         ' must list the same entries that Möglich fills for that pair. For example, Text3 (row 0,
         ' column 2) lists entries 0, 3 and 4, and case "02" fills w, g and b. Change both places
         ' together.
-        lcMatrixText3.Text = vorne + gruen + blau
-        lcMatrixText4.Text = vorne + rot + blau
-        lcMatrixText5.Text = vorne + rot + gruen
+        lcMatrixText3.Text = weiss + gruen + blau
+        lcMatrixText4.Text = weiss + rot + blau
+        lcMatrixText5.Text = weiss + rot + gruen
 
-        lcMatrixText6.Text = schwarz
-        lcMatrixText7.Text = wss
+        lcMatrixText6.Text = alleMoeglich
+        lcMatrixText7.Text = nichtZielfuehrend
 
-        lcMatrixText8.Text = vorne + rot
-        lcMatrixText9.Text = vorne + gruen
-        lcMatrixText10.Text = vorne + blau
+        lcMatrixText8.Text = weiss + rot
+        lcMatrixText9.Text = weiss + gruen
+        lcMatrixText10.Text = weiss + blau
 
-        lcMatrixText11.Text = vorne + gruen + blau
-        lcMatrixText12.Text = vorne + rot
-        lcMatrixText13.Text = wss
+        lcMatrixText11.Text = weiss + gruen + blau
+        lcMatrixText12.Text = weiss + rot
+        lcMatrixText13.Text = nichtZielfuehrend
 
         lcMatrixText14.Text = rot + gruen
         lcMatrixText15.Text = rot + blau
 
-        lcMatrixText16.Text = vorne + rot + blau
-        lcMatrixText17.Text = vorne + gruen
+        lcMatrixText16.Text = weiss + rot + blau
+        lcMatrixText17.Text = weiss + gruen
         lcMatrixText18.Text = rot + gruen
 
-        lcMatrixText19.Text = wss
+        lcMatrixText19.Text = nichtZielfuehrend
 
         lcMatrixText20.Text = gruen + blau
 
-        lcMatrixText21.Text = vorne + rot + gruen
-        lcMatrixText22.Text = vorne + blau
+        lcMatrixText21.Text = weiss + rot + gruen
+        lcMatrixText22.Text = weiss + blau
         lcMatrixText23.Text = rot + blau
         lcMatrixText24.Text = gruen + blau
-        lcMatrixText25.Text = wss
+        lcMatrixText25.Text = nichtZielfuehrend
 
     End Sub
 
@@ -197,7 +196,7 @@ Public Class dashLightingColors
                 ' weiß weiß
                 fill("k")
             Case "01"
-                'weiß silber
+                'weiß schwarz
                 fill("w")
                 fill("s")
                 fill("r")
@@ -220,25 +219,25 @@ Public Class dashLightingColors
                 fill("g")
 
             Case "10"
-                ' silber weiss
+                ' schwarz weiss
                 fill("w")
                 fill("s")
                 fill("r")
                 fill("g")
                 fill("b")
             Case "11"
-                ' silber silber
+                ' schwarz schwarz
                 fill("k")
             Case "12"
-                ' silber rot
+                ' schwarz rot
                 fill("w")
                 fill("r")
             Case "13"
-                ' silber grün
+                ' schwarz grün
                 fill("w")
                 fill("g")
             Case "14"
-                ' silber blau
+                ' schwarz blau
                 fill("w")
                 fill("b")
 
@@ -248,7 +247,7 @@ Public Class dashLightingColors
                 fill("g")
                 fill("b")
             Case "21"
-                ' rot silber
+                ' rot schwarz
                 fill("w")
                 fill("r")
             Case "22"
@@ -269,7 +268,7 @@ Public Class dashLightingColors
                 fill("r")
                 fill("b")
             Case "31"
-                ' grün silber
+                ' grün schwarz
                 fill("w")
                 fill("g")
             Case "32"
@@ -290,7 +289,7 @@ Public Class dashLightingColors
                 fill("r")
                 fill("g")
             Case "41"
-                ' blau silber
+                ' blau schwarz
                 fill("w")
                 fill("b")
             Case "42"
