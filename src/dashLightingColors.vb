@@ -182,7 +182,7 @@ Public Class dashLightingColors
         ' Each index must stay in 0..4 so the two single digits form a unique key; front 2 and
         ' rear 3 give "23". Two-digit or negative values would make keys that collide or match no
         ' case.
-        Dim kombi As String = CStr(main.selectVorne) & CStr(main.selectHinten)
+        Dim kombi As String = main.selectVorne & main.selectHinten
 
 
         ' zeichnet die Kombifarben
