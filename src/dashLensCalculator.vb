@@ -158,13 +158,13 @@ Public Class dashLensCalculator
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        Dim cm As Double = 0
+        Dim mmPerPx As Double = 0
         ' A resolution of 0 (an empty, zero or unreadable box) shows 0 instead of dividing;
         ' otherwise 20 Px/mm gives 1/20 = 0.05 mm/Px.
         If main.resolution <> 0 Then
-            cm = Math.Round(1 / main.resolution, 6)
+            mmPerPx = Math.Round(1 / main.resolution, 6)
         End If
-        lcResolution_now.Text = String.Format("= {0} mm/Px", cm)
+        lcResolution_now.Text = String.Format("= {0} mm/Px", mmPerPx)
 
         calculate()
         ' Must come after calculate(), which re-enables the timer; in the other order the timer

@@ -170,10 +170,10 @@ Public Class main
     Private Sub MousePos_Tick(sender As Object, e As EventArgs) Handles MousePos.Tick
         Dim xPos As Integer = PointToClient(MousePosition).X
         Dim yPos As Integer = PointToClient(MousePosition).Y
-        Dim hlangindex As Integer = 24 * 2
+        Dim languageMenuHeight As Integer = 24 * 2
         ' The menu closes once the pointer leaves a box in form client coordinates: y from 24 to
         ' 103 (55 + 24 * 2) and x from 230 to 350.
-        If yPos < 24 Or yPos > 55 + hlangindex Then
+        If yPos < 24 Or yPos > 55 + languageMenuHeight Then
             setLanguage.Hide()
             MousePos.Stop()
         End If
